@@ -83,9 +83,10 @@ Module modGlobals
         sev.x.DBSelect("TRAMIN", value, conn)
         TRAMIN = value
         sev.x.DBSelect("FTPSTO", value, conn)
+        FTPSTO = value
         sev.x.DBSelect("REVNR", REVNR, conn)
-        FTPSSH = value
         sev.x.DBSelect("FTPSSH", value, conn)
+        FTPSSH = value
         sev.x.DBSelect("FTPFPT", value, conn)
         ' Keeps only the directory part, so a trailing backslash is added before file names are
         ' appended.
@@ -97,6 +98,27 @@ Module modGlobals
         Kill(DBPATH & "Zeiten.mdb")
         FileCopy(My.Application.Info.DirectoryPath & "\Zeiten.mdb", DBPATH & "Zeiten.mdb")
 
+    End Sub
+
+    ''' <summary>
+    ''' The table of the current year: the year as text, e.g. "2026".
+    ''' </summary>
+    Function JahrTB() As String
+        Return CStr(Date.Now.Year)
+    End Function
+
+    ''' <summary>
+    ''' Turns the two-digit code in which frmCONFIG stores the FTP password back into text, in
+    ''' place: "1380" gives "Ab".
+    ''' </summary>
+    Public Sub DecodePwd(ByRef strPwd As String)
+        ' The characters of codes 1 to 99 in order, as frmCONFIG.subCHR assigns them; 10 to 12 are unused.
+        Const strZEICHEN As String = "vwxyzäöüß   ABCDEFGHIJKLMNOPQRSTUVWXYZÄÖÜ0123456789!""§$%&/()=?\{[]}*+~'#;:_,.-abcdefghijklmnopqrstu"
+        Dim strTEXT As String = ""
+        For intZ As Integer = 1 To Len(strPwd) Step 2
+            strTEXT = strTEXT & Mid(strZEICHEN, CInt(Mid(strPwd, intZ, 2)), 1)
+        Next
+        strPwd = strTEXT
     End Sub
 
     Public Sub upgradeOldSettings()
