@@ -65,6 +65,13 @@ Public MustInherit Class TestBasis
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctlX, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Types one character into a box; True when its KeyPress handler swallows it.</summary>
+    Protected Shared Function funGESPERRT(ctlX As Control, chrX As Char) As Boolean
+        Dim eX As New KeyPressEventArgs(chrX)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctlX, {eX})
+        Return eX.Handled
+    End Function
+
     Protected Function funPROTOKOLL() As String
         Dim strDATEI As String = Path.Combine(strTMP, "PROTOKOLL.TXT")
         Return If(File.Exists(strDATEI), File.ReadAllText(strDATEI), "")
@@ -94,7 +101,7 @@ Public MustInherit Class TestBasis
         Next
         File.WriteAllText(strSTAMM, strSTAMMALT)
         Try
-            DeleteSetting("MasterDB")
+            DeleteSetting("MasterDB", "QTMCLOCK10", "DBPATH")
         Catch ex As Exception
         End Try
         Directory.Delete(strTMP, True)
