@@ -63,9 +63,7 @@ Public Class KennwortTests
         subANTWORTEN(strANTWORT)
         frmP.btnOK.PerformClick()
         Dim bolOFFEN As Boolean = funOFFEN(Of frmUrlaub)() IsNot Nothing
-        For Each frmX As Form In Application.OpenForms.Cast(Of Form).ToList()
-            frmX.Dispose()
-        Next
+        subSCHLIESSEN()
         Return bolOFFEN
     End Function
 

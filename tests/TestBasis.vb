@@ -93,12 +93,17 @@ Public MustInherit Class TestBasis
         Return dicX
     End Function
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        tmrANTWORT.Stop()
-        qANTWORT.Clear()
+    ''' <summary>Disposes every open form without raising its closing events.</summary>
+    Protected Shared Sub subSCHLIESSEN()
         For Each frmX As Form In Application.OpenForms.Cast(Of Form).ToList()
             frmX.Dispose()
         Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmrANTWORT.Stop()
+        qANTWORT.Clear()
+        subSCHLIESSEN()
         File.WriteAllText(strSTAMM, strSTAMMALT)
         Try
             DeleteSetting("MasterDB", "QTMCLOCK10", "DBPATH")
