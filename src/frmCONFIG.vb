@@ -606,7 +606,7 @@ Public Class frmCONFIG
     Private Sub frmCONFIG_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
 
         If Len(tbx04.Text) = 0 And Len(tbx06.Text) = 0 Then
-            Application.Exit()
+            End
         End If
 
     End Sub
