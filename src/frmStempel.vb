@@ -11,8 +11,9 @@ Public Class frmStempel
         strPcPROGPATH = My.Application.Info.DirectoryPath
 
         If My.Settings.LOCSVR = "" And My.Settings.FTPSVR = "" Then
-            Dim frmC As New frmCONFIG
-            frmC.ShowDialog()
+            Using frmC As New frmCONFIG
+                frmC.ShowDialog()
+            End Using
         End If
         strCLCKID = My.Settings.CLCKID
         strUSRLST = My.Settings.USRLST
@@ -53,8 +54,9 @@ Public Class frmStempel
     End Sub
 
     Private Sub btnCONFIG_Click(sender As Object, e As EventArgs) Handles btnCONFIG.Click
-        Dim frmC As New frmCONFIG
-        frmC.ShowDialog()
+        Using frmC As New frmCONFIG
+            frmC.ShowDialog()
+        End Using
         strCLCKID = My.Settings.CLCKID
     End Sub
 
