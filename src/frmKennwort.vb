@@ -78,7 +78,7 @@ Public Class frmKennwort
 
         'Prüfung, ob eine PN in der Benutzerliste existiert, wenn ja muss das Kennwort vorhanden sein.
         Try
-            lngPOS1 = InStr(1, strUSRLST, strPcPNPWD)
+            lngPOS1 = InStr(1, "|" & strUSRLST, "|" & strPcPNPWD & ",")
             If lngPOS1 > 0 Then
                 'Der Wert für das Passwort wird gefiltert
                 lngPOS1 = InStr(lngPOS1, strUSRLST, ",")
@@ -110,7 +110,7 @@ Public Class frmKennwort
         Dim lngPOS2 As Integer
         Try
             If txtPWD.Text = Format(Today, "yyyyMMdd") Then
-                lngPOS1 = InStr(1, strUSRLST, strPcPNPWD)
+                lngPOS1 = InStr(1, "|" & strUSRLST, "|" & strPcPNPWD & ",")
                 If lngPOS1 > 0 Then
                     lngPOS2 = InStr(lngPOS1, strUSRLST, "|")
                     If lngPOS2 > 0 Then

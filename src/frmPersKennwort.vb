@@ -14,7 +14,7 @@ Public Class frmPersKennwort
             If MessageBox.Show(strPcERRMES, "Bitte bestätigen", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                 Dim intA1st, intA2nd As Integer
                 Dim strOLD, strNEW As String
-                intA1st = InStr(1, strUSRLST, strPcPNPWD)
+                intA1st = InStr(1, "|" & strUSRLST, "|" & strPcPNPWD & ",")
                 If intA1st > 0 Then
                     intA1st = InStr(intA1st, strUSRLST, ",")
                     intA1st = intA1st + 1
@@ -27,7 +27,7 @@ Public Class frmPersKennwort
                     End If
                     strOLD = strPcPNPWD & "," & strPcURLPWD
                     strNEW = strPcPNPWD & "," & txtPWDNEU.Text
-                    strUSRLST = Replace(strUSRLST, strOLD, strNEW)
+                    strUSRLST = Mid(Replace("|" & strUSRLST, "|" & strOLD & "|", "|" & strNEW & "|", 1, 1), 2)
                 Else
                     strUSRLST = strUSRLST & strPcPNPWD & "," & txtPWDNEU.Text & "|"
                 End If

@@ -26,22 +26,25 @@ Public Class KennwortTests
     Public Sub WrongPasswordOrUnknownPersonOpensNothing()
         Dim frmK As frmKennwort = funGATE("4711,1234|", "4711")
         frmK.txtPWD.Text = "1235"
-        subANTWORTEN("OK", "OK")
+        subANTWORTEN("OK", "OK", "OK")
         frmK.btnOK.PerformClick()
         strPcPNPWD = "0815"
         frmK.txtPWD.Text = "1234"
         frmK.btnOK.PerformClick()
-        Assert.Equal(2, intBOXEN)
+        strPcPNPWD = "471"
+        frmK.btnOK.PerformClick()
+        Assert.Equal(3, intBOXEN)
         Assert.Null(funOFFEN(Of frmUrlaub)())
     End Sub
 
     <Fact>
     Public Sub ResetCodesRemoveOnePasswordOrAll()
-        Dim frmK As frmKennwort = funGATE("4711,1234|0815,9999|", "4711")
+        Dim frmK As frmKennwort = funGATE("14711,1|4711,1234|0815,9999|", "4711")
         frmK.txtPWD.Text = Format(Today, "yyyyMMdd")
         subANTWORTEN("OK")
         frmK.butAEND.PerformClick()
-        Assert.DoesNotContain("4711,", setX.USRLST)
+        Assert.DoesNotContain("|4711,", setX.USRLST)
+        Assert.Contains("14711,1|", setX.USRLST)
         Assert.Contains("0815,9999|", setX.USRLST)
         Assert.NotNull(funOFFEN(Of frmPersKennwort)())
         Assert.Contains("Kennwort gelöscht für Pers.-Nr. 4711", funPROTOKOLL())
@@ -76,6 +79,9 @@ Public Class KennwortTests
         Assert.Contains("Kennwortänderung gestartet", funPROTOKOLL())
         Assert.True(funAENDERN("2468", "1357", "1357", "Yes"))
         Assert.Equal("0815,9999|4711,1357|", setX.USRLST)
+        strUSRLST = "14711,1357|" & strUSRLST
+        Assert.True(funAENDERN("1357", "8642", "8642", "Yes"))
+        Assert.Equal("14711,1357|0815,9999|4711,8642|", setX.USRLST)
     End Sub
 
     <Fact>
