@@ -362,10 +362,24 @@ Public Class frmUrlaub
     End Sub
 
     ''' <summary>
-    ''' Resets all inputs to the designer defaults (whole days, Erholungsurlaub, empty dates and
-    ''' remark), targets the from-date and shows the calendar for picking.
+    ''' Unlocks and resets all inputs to the designer defaults (whole days, Erholungsurlaub, empty
+    ''' dates and remark, no selected request), targets the from-date and shows the calendar for
+    ''' picking.
     ''' </summary>
     Private Sub btnINPUT_Click(sender As System.Object, e As System.EventArgs) Handles btnINPUT.Click
+
+        txtVONDAT.Enabled = True
+        chkVONGANZ.Enabled = True
+        chkVONHALB.Enabled = True
+        txtBISDAT.Enabled = True
+        chkBISGANZ.Enabled = True
+        chkBISHALB.Enabled = True
+        rbtTARIF.Enabled = True
+        rbtSONDER.Enabled = True
+        rbtUEBERST.Enabled = True
+        txtBEMERK.Enabled = True
+        txtLFDNR.Text = ""
+        btnGELESEN.Enabled = False
 
         txtVONDAT.Text = ""
         chkVONGANZ.Checked = True
@@ -455,6 +469,8 @@ Public Class frmUrlaub
             ' the read confirmation.
             If lvwX.SubItems(1).Text.ToString = "3" Or lvwX.SubItems(1).Text.ToString = "4" Then
                 btnGELESEN.Enabled = True
+            Else
+                btnGELESEN.Enabled = False
             End If
 
             ' Locking after filling keeps the selected request read-only on screen, so the later
@@ -490,8 +506,8 @@ Public Class frmUrlaub
         ' prüfen, ob ein Antrag ausgewählt wurde
 
         If txtLFDNR.Text = "" Then
-            ' An empty running number means no row has been clicked since the form opened; the
-            ' OK-only box always leads to Exit Sub.
+            ' An empty running number means no row has been clicked since the form opened or the
+            ' new input began; the OK-only box always leads to Exit Sub.
             strPcERRMES = "QTMCLK10/" & "Bitte wählen Sie zunächst einen Antrag mit Status 3 (genehmigt) oder 4 (abgelehnt) aus!"
             If MessageBox.Show(strPcERRMES, "Bitte beachten!", MessageBoxButtons.OK, MessageBoxIcon.Information) = vbOK Then
                 Exit Sub

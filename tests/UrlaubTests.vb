@@ -39,6 +39,8 @@ Public Class UrlaubTests
         subZEILE(frmU, "7")
         Assert.True(frmU.chkVONHALB.Checked And frmU.chkBISGANZ.Checked And frmU.rbtUEBERST.Checked)
         Assert.True(frmU.btnGELESEN.Enabled)
+        subZEILE(frmU, "5")
+        Assert.False(frmU.btnGELESEN.Enabled)
     End Sub
 
     <Fact>
@@ -107,12 +109,12 @@ Public Class UrlaubTests
         frmU.btnCAL.PerformClick()
         Assert.True(frmU.lvwANTRAG.Visible And Not frmU.CAL01.Visible)
 
-        frmU.txtVONDAT.Text = "x"
-        frmU.txtBEMERK.Text = "x"
-        frmU.rbtUEBERST.Checked = True
+        subZEILE(frmU, "7")
         frmU.btnINPUT.PerformClick()
-        Assert.Equal({"", "", "Kalender aus"}, {frmU.txtVONDAT.Text, frmU.txtBEMERK.Text, frmU.btnCAL.Text})
+        Assert.Equal({"", "", "", "Kalender aus"}, {frmU.txtVONDAT.Text, frmU.txtBEMERK.Text, frmU.txtLFDNR.Text, frmU.btnCAL.Text})
         Assert.True(frmU.rbtTARIF.Checked And frmU.CAL01.Visible And Not frmU.lvwANTRAG.Visible)
+        Assert.True(frmU.txtVONDAT.Enabled And frmU.chkBISHALB.Enabled And frmU.rbtSONDER.Enabled And frmU.txtBEMERK.Enabled)
+        Assert.False(frmU.btnGELESEN.Enabled)
 
         frmU.CAL01.SetDate(#3/1/2027#)
         Assert.Equal("01.03.2027", frmU.txtVONDAT.Text)
