@@ -138,6 +138,8 @@ Public Class frmKennwort
             Me.Close()
             objPERS.Show()
         Catch ex As Exception
+            strPcERRMES = "QTMCLK10/Fehler beim Löschen: " & lngPcOBJNR & ": " & ex.Message & vbNewLine & "Grund: " & Strings.Right(ex.StackTrace, 50) & vbNewLine & "Quelle: " & ex.Source
+            MessageBox.Show(strPcERRMES)        'Fehlerbehandlung
         End Try
     End Sub
 

@@ -40,7 +40,8 @@ Public Class frmPersKennwort
                 frmA.Show()
             End If
         Catch ex As Exception
-
+            strPcERRMES = "QTMCLK10/Fehler beim Ändern: " & lngPcOBJNR & ": " & ex.Message & vbNewLine & "Grund: " & Strings.Right(ex.StackTrace, 50) & vbNewLine & "Quelle: " & ex.Source
+            MessageBox.Show(strPcERRMES)        'Fehlerbehandlung
         End Try
     End Sub
 

@@ -262,7 +262,10 @@ Public Class frmUrlaub
             End If
 
         Catch ex As Exception
-
+            strPcERRMES = "QTMCLK10/" & "Fehler beim Speichern Urlaubsantrag: " & ex.Message & vbNewLine _
+                        & "Grund: " & Microsoft.VisualBasic.Right(ex.StackTrace, 50) & vbNewLine _
+                        & "Quelle: " & ex.Source
+            MessageBox.Show(strPcERRMES)
         End Try
 
     End Sub
@@ -750,7 +753,10 @@ Public Class frmUrlaub
             End If
 
         Catch ex As Exception
-
+            strPcERRMES = "QTMCLK10/" & "Fehler beim Löschen Urlaubsantrag: " & ex.Message & vbNewLine _
+                        & "Grund: " & Microsoft.VisualBasic.Right(ex.StackTrace, 50) & vbNewLine _
+                        & "Quelle: " & ex.Source
+            MessageBox.Show(strPcERRMES)
         End Try
 
     End Sub

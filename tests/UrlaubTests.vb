@@ -70,6 +70,13 @@ Public Class UrlaubTests
         Assert.Equal(1, intBOXEN)
         Assert.Empty(funAUSGABE())
         Assert.Equal("", funPROTOKOLL())
+
+        File.WriteAllText(strTMP & "/FILEOUT", "")
+        frmU.txtVONDAT.Text = "01.03.2027"
+        subANTWORTEN("Yes", "OK")
+        frmU.btnNEU.PerformClick()
+        Assert.Equal(3, intBOXEN)
+        Assert.NotNull(funOFFEN(Of frmUrlaub)())
     End Sub
 
     <Fact>
@@ -94,6 +101,11 @@ Public Class UrlaubTests
     Public Sub WithdrawalWritesStatus9()
         Dim frmU As frmUrlaub = funURLAUB()
         subZEILE(frmU, "5")
+        File.WriteAllText(strTMP & "/FILEOUT", "")
+        subANTWORTEN("Yes", "OK")
+        frmU.btnLOESCH.PerformClick()
+        Assert.Equal(2, intBOXEN)
+        File.Delete(strTMP & "/FILEOUT")
         subANTWORTEN("Yes", "OK")
         frmU.btnLOESCH.PerformClick()
         Dim dicX = funAUSGABE()
