@@ -94,8 +94,7 @@ Module modGlobals
         ' The last two digits of the year followed by the zero-padded month, giving four
         ' characters.
         QTMAKT = Mid(Date.Now.Year, 3) & Format(Date.Now.Month, "00")
-        ' Kill throws if Zeiten.mdb is absent, so the copy below would not run.
-        Kill(DBPATH & "Zeiten.mdb")
+        If System.IO.File.Exists(DBPATH & "Zeiten.mdb") Then Kill(DBPATH & "Zeiten.mdb")
         FileCopy(My.Application.Info.DirectoryPath & "\Zeiten.mdb", DBPATH & "Zeiten.mdb")
 
     End Sub

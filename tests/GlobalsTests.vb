@@ -15,10 +15,10 @@ Public Class GlobalsTests
     End Sub
 
     <Fact>
-    Public Sub ImportWithoutPunchDatabaseThrowsAndCopiesNothing()
+    Public Sub ImportWithoutPunchDatabaseCopiesTheTemplate()
         subSTAMMDATEN()
-        Assert.ThrowsAny(Of Exception)(Sub() importFromMasterDB())
-        Assert.False(File.Exists(strTMP & "/Zeiten.mdb"))
+        importFromMasterDB()
+        Assert.True(File.Exists(strTMP & "/Zeiten.mdb"))
     End Sub
 
     <Fact>
