@@ -120,12 +120,13 @@ Public Class frmCONFIG
     ''' is "".
     ''' </summary>
     Public Function GetHDDSerial(ByVal HDD_idx As Integer) As String
-        Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher("SELECT * FROM Win32_DiskDrive")
-        For Each wmi_HD As ManagementObject In searcher.Get()
-            If CInt(wmi_HD("Index")) = HDD_idx Then
-                Return System.Environment.MachineName & "-" & wmi_HD("Signature").ToString()
-            End If
-        Next
+        Using searcher As ManagementObjectSearcher = New ManagementObjectSearcher("SELECT * FROM Win32_DiskDrive"), colHD As ManagementObjectCollection = searcher.Get()
+            For Each wmi_HD As ManagementObject In colHD
+                If CInt(wmi_HD("Index")) = HDD_idx Then
+                    Return System.Environment.MachineName & "-" & wmi_HD("Signature").ToString()
+                End If
+            Next
+        End Using
         Return ""
     End Function
     ''' <summary>
