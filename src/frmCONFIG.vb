@@ -544,8 +544,6 @@ Public Class frmCONFIG
     ''' </summary>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
 
-        Dim booOIPDA As Boolean = True
-
         If tbx01.Text = "" Then
             MsgBox("Bitte geben Sie die ID der Stempeluhr ein!")
         Else

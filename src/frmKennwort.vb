@@ -71,7 +71,6 @@ Public Class frmKennwort
     End Sub
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
-        Dim objPERS As New frmPersKennwort
         Dim objUrlaub As New frmUrlaub
         Dim lngPOS1 As Integer
         Dim lngPOS2 As Integer

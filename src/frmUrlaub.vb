@@ -58,7 +58,6 @@ Public Class frmUrlaub
             ' die Urlaubsliste anzeigen
 
             Dim intZ As Integer = 0
-            Dim intB As Integer = 0
             Dim lvwX As ListViewItem
 
             ' The lists are parallel: entry intZ of each belongs to one request, so every list

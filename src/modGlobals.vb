@@ -42,10 +42,7 @@ Module modGlobals
     ''' -1, which throws.
     ''' </summary>
     Function LCase_First(input As String) As String
-        Dim retVal As String = ""
-        retVal = UCase(Left(input, 1))
-        retVal = retVal & LCase(Right(input, Len(input) - 1))
-        Return retVal
+        Return UCase(Left(input, 1)) & LCase(Right(input, Len(input) - 1))
     End Function
 
     ''' <summary>
@@ -66,7 +63,6 @@ Module modGlobals
 
 
     Public Sub importFromMasterDB()
-        Dim retval As New List(Of String)
         Dim conn As New OleDbConnection(sev.x.DBMasterString("QTMCLOCK10"))
         Dim value As String = ""
         sev.x.DBSelect("CLCKID", value, conn, True)
