@@ -633,7 +633,7 @@ Public Class frmCONFIG
     Private Sub tbx01_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tbx01.KeyPress
         ' Each typed character is tested on its own against reALPHAGROSS. A character that does
         ' not match is swallowed by setting Handled, so it never reaches tbx01.
-        e.Handled = Not reALPHAGROSS.IsMatch(CStr(e.KeyChar))
+        e.Handled = Not reALPHAGROSS.IsMatch(e.KeyChar)
     End Sub
 
 End Class

@@ -71,19 +71,19 @@ Public Class frmUrlaub
                         ' column 0.
                         lvwX = lvwANTRAG.Items.Add(lstUA1(intZ))
                         With lvwX
-                            .SubItems.Add(lstUA2(intZ).ToString)
-                            .SubItems.Add(lstUA3(intZ).ToString)
-                            .SubItems.Add(lstUA4(intZ).ToString)
-                            .SubItems.Add(lstUA5(intZ).ToString)
-                            .SubItems.Add(lstUA6(intZ).ToString)
-                            .SubItems.Add(lstUA7(intZ).ToString)
-                            .SubItems.Add(lstUA8(intZ).ToString)
-                            .SubItems.Add(lstUA9(intZ).ToString)
-                            .SubItems.Add(lstUA10(intZ).ToString)
-                            .SubItems.Add(lstUA11(intZ).ToString)
-                            .SubItems.Add(lstUA12(intZ).ToString)
-                            .SubItems.Add(lstUA13(intZ).ToString)
-                            .SubItems.Add(lstUA14(intZ).ToString)
+                            .SubItems.Add(lstUA2(intZ))
+                            .SubItems.Add(lstUA3(intZ))
+                            .SubItems.Add(lstUA4(intZ))
+                            .SubItems.Add(lstUA5(intZ))
+                            .SubItems.Add(lstUA6(intZ))
+                            .SubItems.Add(lstUA7(intZ))
+                            .SubItems.Add(lstUA8(intZ))
+                            .SubItems.Add(lstUA9(intZ))
+                            .SubItems.Add(lstUA10(intZ))
+                            .SubItems.Add(lstUA11(intZ))
+                            .SubItems.Add(lstUA12(intZ))
+                            .SubItems.Add(lstUA13(intZ))
+                            .SubItems.Add(lstUA14(intZ))
                         End With
                     End With
                 End If
@@ -430,18 +430,18 @@ Public Class frmUrlaub
             txtBEMERK.Enabled = True
 
             ' txtLFDNR is hidden; it carries the running number that btnGELESEN checks and sends.
-            txtLFDNR.Text = lvwX.SubItems(13).Text.ToString
-            txtVONDAT.Text = lvwX.SubItems(2).Text.ToString
+            txtLFDNR.Text = lvwX.SubItems(13).Text
+            txtVONDAT.Text = lvwX.SubItems(2).Text
             ' Any day-type value other than 1 is shown as a half day.
-            If lvwX.SubItems(3).Text.ToString = "1" Then
+            If lvwX.SubItems(3).Text = "1" Then
                 chkVONGANZ.Checked = True
                 chkVONHALB.Checked = False
             Else
                 chkVONGANZ.Checked = False
                 chkVONHALB.Checked = True
             End If
-            txtBISDAT.Text = lvwX.SubItems(4).Text.ToString
-            If lvwX.SubItems(5).Text.ToString = "1" Then
+            txtBISDAT.Text = lvwX.SubItems(4).Text
+            If lvwX.SubItems(5).Text = "1" Then
                 chkBISGANZ.Checked = True
                 chkBISHALB.Checked = False
             Else
@@ -450,7 +450,7 @@ Public Class frmUrlaub
             End If
 
             ' A leave-type value outside 1 to 3 leaves the previous radio selection in place.
-            Select Case lvwX.SubItems(6).Text.ToString
+            Select Case lvwX.SubItems(6).Text
                 Case "1"
                     rbtTARIF.Checked = True
                     rbtSONDER.Checked = False
@@ -465,11 +465,11 @@ Public Class frmUrlaub
                     rbtUEBERST.Checked = True
             End Select
 
-            txtBEMERK.Text = lvwX.SubItems(12).Text.ToString
+            txtBEMERK.Text = lvwX.SubItems(12).Text
 
             ' Status 3 and 4 are approved and rejected, as listed in lblSTATTX; only these enable
             ' the read confirmation.
-            If lvwX.SubItems(1).Text.ToString = "3" Or lvwX.SubItems(1).Text.ToString = "4" Then
+            If lvwX.SubItems(1).Text = "3" Or lvwX.SubItems(1).Text = "4" Then
                 btnGELESEN.Enabled = True
             Else
                 btnGELESEN.Enabled = False
